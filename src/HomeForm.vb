@@ -69,7 +69,7 @@ Public Class HomeForm
             con.Open()
 
 
-            Dim query As String = "INSERT INTO carttable ([Name], [Type], [Color], [Brand], [Size], [Price]) VALUES (@Name, @Type, @Color, @Brand, @Size, @Price)"
+            Dim query As String = "INSERT INTO carttable ([Name], [Type], [Color], [Brand], [Size], [Price], [Username]) VALUES (@Name, @Type, @Color, @Brand, @Size, @Price, @Username)"
             Dim cmd As New OleDbCommand(query, con)
 
 
@@ -81,6 +81,7 @@ Public Class HomeForm
             cmd.Parameters.AddWithValue("@Brand", brand)
             cmd.Parameters.AddWithValue("@Size", size)
             cmd.Parameters.AddWithValue("@Price", price)
+            cmd.Parameters.AddWithValue("@Username", CurrentUsername)
 
             cmd.ExecuteNonQuery()
 

@@ -63,7 +63,7 @@ Public Class ManagersForm
         Me.OrderTableTableAdapter1.Fill(Me.Login_shoeDataSet16.OrderTable)
         Try
             ' Construct the image file path on the desktop
-            Dim imagePath As String = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\images\logo.png"
+            Dim imagePath As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), "images", "logo.png")
 
             ' Check if the image file exists
             If IO.File.Exists(imagePath) Then
@@ -94,6 +94,8 @@ Public Class ManagersForm
     End Sub
 
     Private Sub LoadDefaultData()
+        Me.ShoetableTableAdapter.Fill(Me.Login_shoeDataSet.Shoetable)
+        Me.UsersTableTableAdapter.Fill(Me.Login_shoeDataSet1.UsersTable)
     End Sub
 
     Private Sub LoadUserData()
@@ -259,7 +261,7 @@ Public Class ManagersForm
         End Try
     End Sub
 
-    Private Function HashPassword(password As String) As String
+    Friend Shared Function HashPassword(password As String) As String
         Using sha256 As SHA256 = SHA256.Create()
             ' SHA-256 gives 32 bytes; "x2" writes each as two lowercase hex digits, so 10 becomes
             ' "0a" and the result is 64 characters long, even for an empty password.
