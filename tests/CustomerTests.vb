@@ -9,11 +9,6 @@ Public Class CustomerTests
         Return Open(Of HomeForm)()
     End Function
 
-    Private Shared Function AddToCart(home As HomeForm, shoeName As String) As List(Of String)
-        Dim row As Integer = Column(home.Dgvshoe, "Name").IndexOf(shoeName)
-        Return Answer(Sub() Raise(home.Dgvshoe, "OnCellContentClick", New DataGridViewCellEventArgs(home.btnAddToCart.Index, row)))
-    End Function
-
     Private Shared Function PlaceOrder(home As HomeForm) As List(Of String)
         AddToCart(home, "Court Classic")
         AddToCart(home, "High Top")

@@ -122,7 +122,7 @@ Public Class ManagerTests
 
         LogIn("john", "john123")
         Dim home As HomeForm = Open(Of HomeForm)()
-        Answer(Sub() Raise(home.Dgvshoe, "OnCellContentClick", New DataGridViewCellEventArgs(home.btnAddToCart.Index, 0)))
+        AddToCart(home, "Air Runner")
         Answer(AddressOf home.btnorder.PerformClick)
 
         Assert.Equal({"mary", "john"}, Column(managers.DgvOrders, "Username"))

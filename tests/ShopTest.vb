@@ -63,6 +63,12 @@ Public MustInherit Class ShopTest
         Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) Convert.ToString(r.Cells(index).Value)).ToList()
     End Function
 
+    ''' <summary>Presses a shoe's Add button in the customer's shoe grid.</summary>
+    Protected Shared Function AddToCart(home As HomeForm, shoeName As String) As List(Of String)
+        Dim row As Integer = Column(home.Dgvshoe, "Name").IndexOf(shoeName)
+        Return Answer(Sub() Raise(home.Dgvshoe, "OnCellContentClick", New DataGridViewCellEventArgs(home.btnAddToCart.Index, row)))
+    End Function
+
     ''' <summary>Runs SQL on the database directly and returns its rows as "a|b|c".</summary>
     Protected Shared Function Query(sql As String) As List(Of String)
         Using con As New SqliteConnection("Data Source=" & DatabasePath)
