@@ -108,8 +108,9 @@ Public Class HomeForm
     Private Sub LoadCartData()
         Try
             If con.State = ConnectionState.Closed Then con.Open()
-            Dim selectQuery As String = "SELECT * FROM carttable"
+            Dim selectQuery As String = "SELECT * FROM carttable WHERE Username = @username"
             Dim da As New OleDbDataAdapter(selectQuery, con)
+            da.SelectCommand.Parameters.AddWithValue("@username", CurrentUsername)
             Dim dt As New DataTable()
             da.Fill(dt)
             DgvCart.DataSource = dt
@@ -181,9 +182,10 @@ Public Class HomeForm
 
             con.Open()
 
-            ' There is no WHERE clause, so this totals every row in carttable.
-            Dim selectQuery As String = "SELECT SUM(Price) FROM carttable"
+            ' Only this user's rows in carttable are totalled.
+            Dim selectQuery As String = "SELECT SUM(Price) FROM carttable WHERE Username = @username"
             Dim cmd As New OleDbCommand(selectQuery, con)
+            cmd.Parameters.AddWithValue("@username", CurrentUsername)
 
 
             Dim totalPrice As Object = cmd.ExecuteScalar()
@@ -309,16 +311,16 @@ Public Class HomeForm
 
         LoadCartData()
         UpdateTotalPrice()
-        ' ClearCart deletes every carttable row, whatever its Username, after the per-user delete
-        ' above.
+        ' ClearCart deletes only this user's carttable rows, as the delete above does.
         ClearCart()
 
     End Sub
     Private Sub ClearCart()
         Try
             If con.State = ConnectionState.Closed Then con.Open()
-            Dim deleteQuery As String = "DELETE FROM carttable"
+            Dim deleteQuery As String = "DELETE FROM carttable WHERE Username = @username"
             Dim cmd As New OleDbCommand(deleteQuery, con)
+            cmd.Parameters.AddWithValue("@username", CurrentUsername)
             cmd.ExecuteNonQuery()
 
         Catch ex As OleDbException
@@ -360,9 +362,10 @@ Public Class HomeForm
         End Try
 
 
-        ' This runs after the connection is closed, so the list is rebuilt even if the delete
-        ' failed.
+        ' This runs after the connection is closed, so the list and its total are rebuilt even if
+        ' the delete failed.
         LoadListOrders()
+        UpdateTotalOrderPrice()
 
 
     End Sub

@@ -61,13 +61,14 @@ Public Class CustomerTests
     End Sub
 
     <Fact>
-    Public Sub PlacingAnOrderMovesTheCartIntoOrders()
+    Public Sub PlacingAnOrderMovesTheCartIntoOrdersAndKeepsOtherCarts()
         Dim home As HomeForm = OpenHome()
+        Query("INSERT INTO carttable ([Name], [Type], Color, Brand, [Size], Price, Username) VALUES ('Trail Boot', 'Hiking', 'Brown', 'Merrell', '44', 140, 'mary')")
 
         Assert.Equal({"Your items have been ordered. Thank you!"}, PlaceOrder(home))
 
         Assert.Equal({"john|Court Classic|80", "john|High Top|55"}, Query("SELECT Username, ItemName, Price FROM OrderTable"))
-        Assert.Empty(Query("SELECT * FROM carttable"))
+        Assert.Equal({"mary"}, Query("SELECT Username FROM carttable"))
         Assert.Empty(Column(home.DgvCart, "Name"))
         Assert.Equal("0", home.lbl_price.Text)
     End Sub
