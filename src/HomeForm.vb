@@ -275,16 +275,16 @@ Public Class HomeForm
                 Dim size As String = row("Size").ToString()
 
 
-                Dim derQuery As String = "INSERT INTO OrderTable ([Username], [ItemName], [Type], [Brand], [Color], [Price], [Size]) VALUES (@username, @itemName, @itemType, @itemBrand, @itemColor, @itemPrice, @itemSize)"
-                Dim derCmd As New OleDbCommand(derQuery, con)
-                derCmd.Parameters.AddWithValue("@username", CurrentUsername)
-                derCmd.Parameters.AddWithValue("@itemName", itemName)
-                derCmd.Parameters.AddWithValue("@itemType", type)
-                derCmd.Parameters.AddWithValue("@itemBrand", brand)
-                derCmd.Parameters.AddWithValue("@itemColor", color)
-                derCmd.Parameters.AddWithValue("@itemPrice", price)
-                derCmd.Parameters.AddWithValue("@itemSize", size)
-                derCmd.ExecuteNonQuery()
+                Dim orderQuery As String = "INSERT INTO OrderTable ([Username], [ItemName], [Type], [Brand], [Color], [Price], [Size]) VALUES (@username, @itemName, @itemType, @itemBrand, @itemColor, @itemPrice, @itemSize)"
+                Dim orderCmd As New OleDbCommand(orderQuery, con)
+                orderCmd.Parameters.AddWithValue("@username", CurrentUsername)
+                orderCmd.Parameters.AddWithValue("@itemName", itemName)
+                orderCmd.Parameters.AddWithValue("@itemType", type)
+                orderCmd.Parameters.AddWithValue("@itemBrand", brand)
+                orderCmd.Parameters.AddWithValue("@itemColor", color)
+                orderCmd.Parameters.AddWithValue("@itemPrice", price)
+                orderCmd.Parameters.AddWithValue("@itemSize", size)
+                orderCmd.ExecuteNonQuery()
             Next
 
 
