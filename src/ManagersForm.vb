@@ -68,10 +68,9 @@ Public Class ManagersForm
             ' Check if the image file exists
             If IO.File.Exists(imagePath) Then
                 ' Load the image into PictureBox1
-                Dim img As New Bitmap(imagePath)
                 ' A Bitmap made from a path keeps that file open for as long as the image is in
                 ' use.
-                PictureBox1.Image = img
+                PictureBox1.Image = New Bitmap(imagePath)
                 PictureBox1.Name = "PictureBox1"
                 ' This shrinks the box from its designer size of 159x147 to 50x50.
                 PictureBox1.Size = New Size(50, 50)
@@ -104,9 +103,9 @@ Public Class ManagersForm
             ' open would throw in the next handler.
             con.Open()
             Dim query As String = "SELECT * FROM UsersTable"
-            Dim command As New OleDbDataAdapter(query, con)
+            Dim adapter As New OleDbDataAdapter(query, con)
             Dim data As New DataSet
-            command.Fill(data, "Users")
+            adapter.Fill(data, "Users")
             ' The grid does not generate its own columns, so the result must keep the field names
             ' ID, Username and Password for the designer columns to show data.
             DgvUsers.DataSource = data.Tables("Users")
@@ -122,9 +121,9 @@ Public Class ManagersForm
         Try
             con.Open()
             Dim query As String = "SELECT * FROM Shoetable"
-            Dim command As New OleDbDataAdapter(query, con)
+            Dim adapter As New OleDbDataAdapter(query, con)
             Dim data As New DataSet
-            command.Fill(data, "Shoes")
+            adapter.Fill(data, "Shoes")
             DgvShoe.DataSource = data.Tables("Shoes")
 
         Catch ex As Exception
@@ -139,9 +138,9 @@ Public Class ManagersForm
             con.Open()
 
             Dim query As String = "SELECT * FROM OrderTable"
-            Dim command As New OleDbDataAdapter(query, con)
+            Dim adapter As New OleDbDataAdapter(query, con)
             Dim data As New DataSet
-            command.Fill(data, "Orders")
+            adapter.Fill(data, "Orders")
 
             ' Clear existing data source (if any) and refresh DataGridView
             DgvOrders.DataSource = Nothing
